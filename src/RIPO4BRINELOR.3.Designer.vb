@@ -1,0 +1,4 @@
+Partial Public Class RIPO4BRINELOR
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
