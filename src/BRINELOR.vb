@@ -113,7 +113,7 @@ Public Class BRINELOR
                     XmlStore = New XmlDocument
                     XmlStore.LoadXml(ResultStore)
                 Else
-                    Throw New ApplicationException(ResultData & " - ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(ResultStore & " - ssp_GetStoreDetails4PrintOut")
                 End If
             End If
 
@@ -231,7 +231,7 @@ Public Class BRINELOR
                     XmlSup = New XmlDocument
                     XmlSup.LoadXml(Results)
                 Else
-                    Throw New ApplicationException(ResultData & " - ssp_GetSupplierDetails4PrintOut")
+                    Throw New ApplicationException(Results & " - ssp_GetSupplierDetails4PrintOut")
                 End If
             End If
 

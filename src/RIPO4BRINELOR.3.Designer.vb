@@ -1,4 +1,0 @@
-Partial Public Class RIPO4BRINELOR
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
