@@ -118,105 +118,108 @@ Public Class BRINELOR
             End If
 
             ' Only the first Store node is used. Each attribute read below needs that attribute to
-            ' be present, because reading Value from a missing attribute fails.
-            XmlNodeStore = XmlStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
+            ' be present, because reading Value from a missing attribute fails. With StoreCode 0 no
+            ' store is read, and its address and tax numbers stay empty.
+            If XmlStore IsNot Nothing Then XmlNodeStore = XmlStore.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
             ' The store brand name wins, and the client name is the fallback. The chosen name also
             ' appears in the "Invoice to be raised on" line at the end.
-            If XmlNodeStore.Attributes("StoreBrandName").Value <> "" Then
+            If XmlNodeStore IsNot Nothing AndAlso XmlNodeStore.Attributes("StoreBrandName").Value <> "" Then
                 SupName = XmlNodeStore.Attributes("StoreBrandName").Value
             Else
                 SupName = Setup.GetClientName(Con)
             End If
 
-            ' Two address forms are built side by side. SBuilder is multi-line and goes to
-            ' CellStoreAdd, and SBuilder1 is mostly single-line and goes to lblStoreAddress. A
-            ' trailing comma is added only when another part follows.
-            If (SupName <> "") And (XmlNodeStore.Attributes("Address1").Value <> "") Then
-                SBuilder.Append(SupName & "," & vbCrLf)
+            If XmlNodeStore IsNot Nothing Then
+                ' Two address forms are built side by side. SBuilder is multi-line and goes to
+                ' CellStoreAdd, and SBuilder1 is mostly single-line and goes to lblStoreAddress. A
+                ' trailing comma is added only when another part follows.
+                If (SupName <> "") And (XmlNodeStore.Attributes("Address1").Value <> "") Then
+                    SBuilder.Append(SupName & "," & vbCrLf)
 
-                SBuilder1.Append(SupName & ",")
-            Else
-                SBuilder.Append(SupName & vbCrLf)
+                    SBuilder1.Append(SupName & ",")
+                Else
+                    SBuilder.Append(SupName & vbCrLf)
 
-                SBuilder1.Append(SupName)
-            End If
+                    SBuilder1.Append(SupName)
+                End If
 
-            If (XmlNodeStore.Attributes("Address1").Value <> "") And (XmlNodeStore.Attributes("Address2").Value <> "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address1").Value & "," & vbCrLf)
+                If (XmlNodeStore.Attributes("Address1").Value <> "") And (XmlNodeStore.Attributes("Address2").Value <> "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address1").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address1").Value & ",")
-            ElseIf (XmlNodeStore.Attributes("Address1").Value <> "") And (XmlNodeStore.Attributes("Address2").Value = "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address1").Value & "," & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address1").Value & ",")
+                ElseIf (XmlNodeStore.Attributes("Address1").Value <> "") And (XmlNodeStore.Attributes("Address2").Value = "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address1").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address1").Value & ",")
-            ElseIf (XmlNodeStore.Attributes("Address1").Value = "") And (XmlNodeStore.Attributes("Address2").Value <> "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address1").Value & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address1").Value & ",")
+                ElseIf (XmlNodeStore.Attributes("Address1").Value = "") And (XmlNodeStore.Attributes("Address2").Value <> "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address1").Value & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address1").Value)
-            End If
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address1").Value)
+                End If
 
-            If (XmlNodeStore.Attributes("Address2").Value <> "") And (XmlNodeStore.Attributes("Address3").Value <> "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address2").Value & "," & vbCrLf)
+                If (XmlNodeStore.Attributes("Address2").Value <> "") And (XmlNodeStore.Attributes("Address3").Value <> "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address2").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address2").Value & ",")
-            ElseIf (XmlNodeStore.Attributes("Address2").Value <> "") And (XmlNodeStore.Attributes("Address3").Value = "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address2").Value & "," & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address2").Value & ",")
+                ElseIf (XmlNodeStore.Attributes("Address2").Value <> "") And (XmlNodeStore.Attributes("Address3").Value = "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address2").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address2").Value & ",")
-            ElseIf (XmlNodeStore.Attributes("Address2").Value = "") And (XmlNodeStore.Attributes("Address3").Value <> "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address2").Value & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address2").Value & ",")
+                ElseIf (XmlNodeStore.Attributes("Address2").Value = "") And (XmlNodeStore.Attributes("Address3").Value <> "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address2").Value & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address2").Value)
-            End If
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address2").Value)
+                End If
 
-            If (XmlNodeStore.Attributes("Address3").Value <> "") Then
-                SBuilder.Append(XmlNodeStore.Attributes("Address3").Value & "," & vbCrLf)
+                If (XmlNodeStore.Attributes("Address3").Value <> "") Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Address3").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Address3").Value)
-            End If
+                    SBuilder1.Append(XmlNodeStore.Attributes("Address3").Value)
+                End If
 
-            ' This landline text goes only into the multi-line block and has no line break after
-            ' it.
-            If (XmlNodeStore.Attributes("LandLine").Value <> "") Then
-                SBuilder.Append("Phone : " & XmlNodeStore.Attributes("LandLine").Value)
-            End If
+                ' This landline text goes only into the multi-line block and has no line break after
+                ' it.
+                If (XmlNodeStore.Attributes("LandLine").Value <> "") Then
+                    SBuilder.Append("Phone : " & XmlNodeStore.Attributes("LandLine").Value)
+                End If
 
-            ' A pincode of "0" is treated the same as an empty pincode.
-            If (XmlNodeStore.Attributes("CityName").Value <> "") And ((XmlNodeStore.Attributes("Pincode").Value <> "") And (XmlNodeStore.Attributes("Pincode").Value <> "0")) Then
-                SBuilder.Append(XmlNodeStore.Attributes("CityName").Value & " - " & XmlNodeStore.Attributes("Pincode").Value & vbCrLf)
+                ' A pincode of "0" is treated the same as an empty pincode.
+                If (XmlNodeStore.Attributes("CityName").Value <> "") And ((XmlNodeStore.Attributes("Pincode").Value <> "") And (XmlNodeStore.Attributes("Pincode").Value <> "0")) Then
+                    SBuilder.Append(XmlNodeStore.Attributes("CityName").Value & " - " & XmlNodeStore.Attributes("Pincode").Value & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("CityName").Value & " - " & XmlNodeStore.Attributes("Pincode").Value & vbCrLf)
-            ElseIf (XmlNodeStore.Attributes("CityName").Value <> "") And ((XmlNodeStore.Attributes("Pincode").Value = "") Or (XmlNodeStore.Attributes("Pincode").Value = "0")) Then
-                SBuilder.Append(XmlNodeStore.Attributes("CityName").Value & "," & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("CityName").Value & " - " & XmlNodeStore.Attributes("Pincode").Value & vbCrLf)
+                ElseIf (XmlNodeStore.Attributes("CityName").Value <> "") And ((XmlNodeStore.Attributes("Pincode").Value = "") Or (XmlNodeStore.Attributes("Pincode").Value = "0")) Then
+                    SBuilder.Append(XmlNodeStore.Attributes("CityName").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("CityName").Value & ",")
-            ElseIf (XmlNodeStore.Attributes("CityName").Value = "") And ((XmlNodeStore.Attributes("Pincode").Value <> "") And (XmlNodeStore.Attributes("Pincode").Value <> "0")) Then
-                SBuilder.Append(XmlNodeStore.Attributes("Pincode").Value & "," & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("CityName").Value & ",")
+                ElseIf (XmlNodeStore.Attributes("CityName").Value = "") And ((XmlNodeStore.Attributes("Pincode").Value <> "") And (XmlNodeStore.Attributes("Pincode").Value <> "0")) Then
+                    SBuilder.Append(XmlNodeStore.Attributes("Pincode").Value & "," & vbCrLf)
 
-                SBuilder1.Append(XmlNodeStore.Attributes("Pincode").Value & ",")
-            End If
-            ' Landline takes priority over mobile, and only one phone number is printed.
-            If XmlNodeStore.Attributes("LandLine").Value <> "" Then
-                SBuilder.Append("Phone No : " & XmlNodeStore.Attributes("LandLine").Value & vbCrLf)
+                    SBuilder1.Append(XmlNodeStore.Attributes("Pincode").Value & ",")
+                End If
+                ' Landline takes priority over mobile, and only one phone number is printed.
+                If XmlNodeStore.Attributes("LandLine").Value <> "" Then
+                    SBuilder.Append("Phone No : " & XmlNodeStore.Attributes("LandLine").Value & vbCrLf)
 
-                SBuilder1.Append("Phone No : " & XmlNodeStore.Attributes("LandLine").Value)
-            ElseIf XmlNodeStore.Attributes("Mobile").Value <> "" Then
-                SBuilder.Append("Phone No : " & XmlNodeStore.Attributes("Mobile").Value & vbCrLf)
+                    SBuilder1.Append("Phone No : " & XmlNodeStore.Attributes("LandLine").Value)
+                ElseIf XmlNodeStore.Attributes("Mobile").Value <> "" Then
+                    SBuilder.Append("Phone No : " & XmlNodeStore.Attributes("Mobile").Value & vbCrLf)
 
-                SBuilder1.Append("Phone No : " & XmlNodeStore.Attributes("Mobile").Value)
-            End If
+                    SBuilder1.Append("Phone No : " & XmlNodeStore.Attributes("Mobile").Value)
+                End If
 
-            XRPurchaseOrder.lblStoreAddress.Text = Sbuilder1.ToString
-            XRPurchaseOrder.CellStoreAdd.Text = SBuilder.ToString
+                XRPurchaseOrder.lblStoreAddress.Text = Sbuilder1.ToString
+                XRPurchaseOrder.CellStoreAdd.Text = SBuilder.ToString
 
-            If (XmlNodeStore.Attributes("TINNumber").Value) <> "" Then
-                XRPurchaseOrder.CellstoreVatAndLST.Text = (XmlNodeStore.Attributes("TINNumber").Value)
-            End If
+                If (XmlNodeStore.Attributes("TINNumber").Value) <> "" Then
+                    XRPurchaseOrder.CellstoreVatAndLST.Text = (XmlNodeStore.Attributes("TINNumber").Value)
+                End If
 
 
-            If (XmlNodeStore.Attributes("CSTNumber").Value) <> "" Then
-                XRPurchaseOrder.CellStoreCST.Text = (XmlNodeStore.Attributes("CSTNumber").Value)
+                If (XmlNodeStore.Attributes("CSTNumber").Value) <> "" Then
+                    XRPurchaseOrder.CellStoreCST.Text = (XmlNodeStore.Attributes("CSTNumber").Value)
+                End If
             End If
 
             XRPurchaseOrder.CellPODay.Text = "( " & DS.Tables(0).Rows(0).Item("IndentDay") & " )"
@@ -238,67 +241,69 @@ Public Class BRINELOR
 
             Dim XmlSupnode As XmlNode
             ' As with the store, only the first Supplier node is read, and every attribute used
-            ' must exist.
-            XmlSupnode = XmlSup.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
+            ' must exist. Without a warehouse code no supplier is read, and its block stays empty.
+            If XmlSup IsNot Nothing Then
+                XmlSupnode = XmlSup.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
 
-            If XmlSupnode.Attributes("SupplierName").Value <> "" Or Not (XmlSupnode.Attributes("SupplierName").Value Is Nothing) Then
-                Supname1 = XmlSupnode.Attributes("SupplierName").Value
-            End If
+                If XmlSupnode.Attributes("SupplierName").Value <> "" Or Not (XmlSupnode.Attributes("SupplierName").Value Is Nothing) Then
+                    Supname1 = XmlSupnode.Attributes("SupplierName").Value
+                End If
 
-            XRPurchaseOrder.CellSupplierID.Text = XmlSupnode.Attributes("SupplierCode").Value
+                XRPurchaseOrder.CellSupplierID.Text = XmlSupnode.Attributes("SupplierCode").Value
 
-            If (XmlSupnode.Attributes("SupplierName").Value) <> "" Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SupplierName").Value & ", " & vbCrLf)
-            End If
+                If (XmlSupnode.Attributes("SupplierName").Value) <> "" Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SupplierName").Value & ", " & vbCrLf)
+                End If
 
-            If (XmlSupnode.Attributes("SPAddress1").Value <> "") And (XmlSupnode.Attributes("SPAddress2").Value <> "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress1").Value & "," & vbCrLf)
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress2").Value & "," & vbCrLf)
-            ElseIf (XmlSupnode.Attributes("SPAddress1").Value <> "") And (XmlSupnode.Attributes("SPAddress2").Value = "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress1").Value & "," & vbCrLf)
-            ElseIf (XmlSupnode.Attributes("SPAddress1").Value = "") And (XmlSupnode.Attributes("SPAddress2").Value <> "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress2").Value & "," & vbCrLf)
-            End If
+                If (XmlSupnode.Attributes("SPAddress1").Value <> "") And (XmlSupnode.Attributes("SPAddress2").Value <> "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress1").Value & "," & vbCrLf)
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress2").Value & "," & vbCrLf)
+                ElseIf (XmlSupnode.Attributes("SPAddress1").Value <> "") And (XmlSupnode.Attributes("SPAddress2").Value = "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress1").Value & "," & vbCrLf)
+                ElseIf (XmlSupnode.Attributes("SPAddress1").Value = "") And (XmlSupnode.Attributes("SPAddress2").Value <> "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress2").Value & "," & vbCrLf)
+                End If
 
-            If (XmlSupnode.Attributes("SPAddress3").Value <> "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress3").Value & "," & vbCrLf)
-            End If
+                If (XmlSupnode.Attributes("SPAddress3").Value <> "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPAddress3").Value & "," & vbCrLf)
+                End If
 
-            If (XmlSupnode.Attributes("SPLandLine").Value <> "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPLandLine").Value)
-            End If
+                If (XmlSupnode.Attributes("SPLandLine").Value <> "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPLandLine").Value)
+                End If
 
 
-            ' In the supplier block a pincode of "0" is printed, unlike in the store block.
-            If (XmlSupnode.Attributes("SPCityName").Value) <> "" And (XmlSupnode.Attributes("SPPinCode").Value <> "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPCityName").Value & "- " & XmlSupnode.Attributes("SPPinCode").Value & vbCrLf)
-            ElseIf (XmlSupnode.Attributes("SPCityName").Value) <> "" And (XmlSupnode.Attributes("SPPinCode").Value = "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPCityName").Value & "," & vbCrLf)
-            ElseIf (XmlSupnode.Attributes("SPCityName").Value = "") And (XmlSupnode.Attributes("SPPinCode").Value <> "") Then
-                SupSBuilder1.Append(XmlSupnode.Attributes("SPPinCode").Value & "," & vbCrLf)
-            End If
+                ' In the supplier block a pincode of "0" is printed, unlike in the store block.
+                If (XmlSupnode.Attributes("SPCityName").Value) <> "" And (XmlSupnode.Attributes("SPPinCode").Value <> "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPCityName").Value & "- " & XmlSupnode.Attributes("SPPinCode").Value & vbCrLf)
+                ElseIf (XmlSupnode.Attributes("SPCityName").Value) <> "" And (XmlSupnode.Attributes("SPPinCode").Value = "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPCityName").Value & "," & vbCrLf)
+                ElseIf (XmlSupnode.Attributes("SPCityName").Value = "") And (XmlSupnode.Attributes("SPPinCode").Value <> "") Then
+                    SupSBuilder1.Append(XmlSupnode.Attributes("SPPinCode").Value & "," & vbCrLf)
+                End If
 
-            If XmlSupnode.Attributes("SPLandLine").Value <> "" Then
-                SupSBuilder1.Append(" Phone No : " & XmlSupnode.Attributes("SPLandLine").Value & vbCrLf)
-            ElseIf XmlSupnode.Attributes("SPMobile").Value <> "" Then
-                SupSBuilder1.Append(" Phone No : " & XmlSupnode.Attributes("SPMobile").Value & vbCrLf)
-            End If
+                If XmlSupnode.Attributes("SPLandLine").Value <> "" Then
+                    SupSBuilder1.Append(" Phone No : " & XmlSupnode.Attributes("SPLandLine").Value & vbCrLf)
+                ElseIf XmlSupnode.Attributes("SPMobile").Value <> "" Then
+                    SupSBuilder1.Append(" Phone No : " & XmlSupnode.Attributes("SPMobile").Value & vbCrLf)
+                End If
 
-            Dim PoDate As Date
+                Dim PoDate As Date
 
-            ' A validity of 0 days skips this date. For example, 30 days are added to the header
-            ' PODate and the result is shown as dd/MM/yyyy.
-            If CDbl(XmlSupnode.Attributes("POValidityDays").Value) <> 0 Then
-                PoDate = Helper.DateFormat(CStr(DS.Tables(0).Rows(0).Item("PODate")))
-                PoValiddate = PoDate.AddDays(XmlSupnode.Attributes("POValidityDays").Value)
-                XRPurchaseOrder.CellPOValid.Text = Format(CDate(PoValiddate), "dd/MM/yyyy")
-            End If
+                ' A validity of 0 days skips this date. For example, 30 days are added to the header
+                ' PODate and the result is shown as dd/MM/yyyy.
+                If CDbl(XmlSupnode.Attributes("POValidityDays").Value) <> 0 Then
+                    PoDate = Helper.DateFormat(CStr(DS.Tables(0).Rows(0).Item("PODate")))
+                    PoValiddate = PoDate.AddDays(XmlSupnode.Attributes("POValidityDays").Value)
+                    XRPurchaseOrder.CellPOValid.Text = Format(CDate(PoValiddate), "dd/MM/yyyy")
+                End If
 
-            If (XmlSupnode.Attributes("TDCSTNumber").Value <> "") Then
-                XRPurchaseOrder.CellsuppCST.Text = (XmlSupnode.Attributes("TDCSTNumber").Value)
-            End If
-            If (XmlSupnode.Attributes("TDTINNumber").Value <> "") Then
-                XRPurchaseOrder.CellSupplVATANDLST.Text = (XmlSupnode.Attributes("TDTINNumber").Value)
+                If (XmlSupnode.Attributes("TDCSTNumber").Value <> "") Then
+                    XRPurchaseOrder.CellsuppCST.Text = (XmlSupnode.Attributes("TDCSTNumber").Value)
+                End If
+                If (XmlSupnode.Attributes("TDTINNumber").Value <> "") Then
+                    XRPurchaseOrder.CellSupplVATANDLST.Text = (XmlSupnode.Attributes("TDTINNumber").Value)
+                End If
             End If
 
             XRPurchaseOrder.XrCellToSuppAddress.Text = SupSBuilder1.ToString

@@ -109,9 +109,9 @@ CREATE FUNCTION ssp_GetInternalPOCopyHeader4Print(gdate text, gseries text, gnum
     LANGUAGE sql AS $$
     SELECT to_char(h.ipo_date, 'DD/MM/YYYY'), to_char(h.ipo_date, 'DD/MM/YYYY'), to_char(h.ipo_date, 'FMDay'),
         h.status_desc, h.warehouse_code,
-        to_char(h.ipo_date + s.lead_time_days, 'DD/MM/YYYY'),
-        to_char(h.ipo_date + s.lead_time_days, 'FMDay'),
-        to_char(h.ipo_date + s.lead_time_days + s.po_validity_days, 'DD/MM/YYYY'),
+        to_char(h.ipo_date + coalesce(s.lead_time_days, 0), 'DD/MM/YYYY'),
+        to_char(h.ipo_date + coalesce(s.lead_time_days, 0), 'FMDay'),
+        to_char(h.ipo_date + coalesce(s.lead_time_days + s.po_validity_days, 0), 'DD/MM/YYYY'),
         h.valid, coalesce(sum(l.quantity), 0), coalesce(sum(l.quantity * l.purchase_price), 0),
         coalesce(sum(l.vat_amount), 0), h.remarks
     FROM ipo_header h

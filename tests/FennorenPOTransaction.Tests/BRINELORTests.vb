@@ -73,6 +73,15 @@ Public Class BRINELORTests
         Assert.Contains("Invoice to be raised on Fennoren Retail", PrintedText(44, 2))
     End Sub
 
+    <Theory>
+    <InlineData(47, 0, "Fennoren Retail")>
+    <InlineData(48, 1, "Brinelor Foods")>
+    Public Sub OrderWithoutStoreCodeOrWarehouseCodeStillPrints(ByVal number As Integer, ByVal store As Integer, ByVal invoicedTo As String)
+        Dim text As String = PrintedText(number, store)
+        Assert.Contains("PO Number IP" & number, text)
+        Assert.Contains("Invoice to be raised on " & invoicedTo, text)
+    End Sub
+
     <Fact>
     Public Sub StoreProcedureOtherAnswerRaisesItWithTheProcedureName()
         Dim ex = Assert.Throws(Of ApplicationException)(Function() CreatePrint(46, 9))

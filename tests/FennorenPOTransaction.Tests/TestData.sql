@@ -19,7 +19,9 @@ INSERT INTO ipo_header (ipo_date, ipo_series, ipo_number, store_code, pending, w
            ('2026-12-01', 'IP', 43, 1, false, 'W01', 'Cancelled', '', false),
            ('2026-12-01', 'IP', 44, 2, false, 'W01', 'Approved', '', true),
            ('2026-12-01', 'IP', 45, 3, false, 'W01', 'Approved', '', true),
-           ('2026-12-01', 'IP', 46, 9, false, 'W01', 'Approved', '', true);
+           ('2026-12-01', 'IP', 46, 9, false, 'W01', 'Approved', '', true),
+           ('2026-12-01', 'IP', 47, 0, false, 'W01', 'Approved', '', true),
+           ('2026-12-01', 'IP', 48, 1, false, '', 'Approved', '', true);
 
 INSERT INTO ipo_line VALUES
     ('2026-12-01', 'IP', 42, 1, false, 1, '8901000000011', 'P100', 'Basmati Rice 5kg', 5, 'BAG', 12.50, 3.13, 'VAT 5%'),
