@@ -2,7 +2,7 @@
 # Builds the library and runs its tests against a new test database on this machine's PostgreSQL.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-pg_ctlcluster 15 main status >/dev/null || pg_ctlcluster 15 main start
+pg_isready -q || pg_ctlcluster 15 main start  # a stale pid file can make "status" say running
 as_postgres() { runuser -u postgres -- psql -qtAX -v ON_ERROR_STOP=1 "$@"; }
 [ "$(as_postgres -c "SELECT 1 FROM pg_roles WHERE rolname = 'shopaid'")" = 1 ] ||
   as_postgres -c "CREATE ROLE shopaid LOGIN PASSWORD 'shopaid'"
