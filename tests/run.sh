@@ -2,7 +2,8 @@
 # Builds the library and runs its tests against a new test database on this machine's PostgreSQL.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-pg_isready -q || pg_ctlcluster 15 main start  # a stale pid file can make "status" say running
+# A server killed without shutting down leaves its pid and socket lock files; while none answers, they are stale.
+pg_isready -q || { rm -f /var/run/postgresql/.s.PGSQL.5432.lock; pg_ctlcluster 15 main start; }
 as_postgres() { runuser -u postgres -- psql -qtAX -v ON_ERROR_STOP=1 "$@"; }
 [ "$(as_postgres -c "SELECT 1 FROM pg_roles WHERE rolname = 'shopaid'")" = 1 ] ||
   as_postgres -c "CREATE ROLE shopaid LOGIN PASSWORD 'shopaid'"
