@@ -30,14 +30,14 @@ Public Class BRINELOR
         Dim XmlSup As XmlDocument
         Dim XmlStore As XmlDocument
         Dim XmlNodeStore As XmlNode
-        Dim SupName As String = ""
+        Dim StoreName As String = ""
         Dim Supname1 As String
         Dim Results As String
         Dim DS As DataSet
         Dim CST As Double = 0, TIN As Double
-        Dim ResultData, ResultStore, ResultData4Supp As String
+        Dim ResultData, ResultStore, ResultDetails As String
         Dim DsDetails, DS1 As DataSet
-        Dim SBuilder, Sbuilder1 As New StringBuilder
+        Dim SBuilder, SBuilder1 As New StringBuilder
         Dim Hst As Hashtable
         Dim Length, modlength As Integer
         Dim PoValiddate As String
@@ -81,7 +81,7 @@ Public Class BRINELOR
             Hst.Add("gNumber", m_IPONumber)
             Hst.Add("SCode", m_StoreCode)
             Hst.Add("RCode", CInt(m_Mode))
-            ResultData4Supp = Web.Util4IPOPrint.IPOPrintHelper.GetInternalPOCopyDetail4Print(Con, Hst, m_isPending, 0)
+            ResultDetails = Web.Util4IPOPrint.IPOPrintHelper.GetInternalPOCopyDetail4Print(Con, Hst, m_isPending, 0)
 
             m_IPONo = m_IPOSeries & m_IPONumber
             Dim sDigit As String = Web.Help.Helper.GetPrecision4XtraReports(Con, False, m_StoreCode, False, Nothing, False, Nothing)
@@ -95,7 +95,7 @@ Public Class BRINELOR
             ' must contain at least one row.
             DS.ReadXml(stream)
 
-            stream = New IO.StringReader(ResultData4Supp)
+            stream = New IO.StringReader(ResultDetails)
 
             DsDetails = New DataSet
             DsDetails.ReadXml(stream)
@@ -125,23 +125,23 @@ Public Class BRINELOR
             ' The store brand name wins, and the client name is the fallback. The chosen name also
             ' appears in the "Invoice to be raised on" line at the end.
             If XmlNodeStore IsNot Nothing AndAlso XmlNodeStore.Attributes("StoreBrandName").Value <> "" Then
-                SupName = XmlNodeStore.Attributes("StoreBrandName").Value
+                StoreName = XmlNodeStore.Attributes("StoreBrandName").Value
             Else
-                SupName = Setup.GetClientName(Con)
+                StoreName = Setup.GetClientName(Con)
             End If
 
             If XmlNodeStore IsNot Nothing Then
                 ' Two address forms are built side by side. SBuilder is multi-line and goes to
                 ' CellStoreAdd, and SBuilder1 is mostly single-line and goes to lblStoreAddress. A
                 ' trailing comma is added only when another part follows.
-                If (SupName <> "") And (XmlNodeStore.Attributes("Address1").Value <> "") Then
-                    SBuilder.Append(SupName & "," & vbCrLf)
+                If (StoreName <> "") And (XmlNodeStore.Attributes("Address1").Value <> "") Then
+                    SBuilder.Append(StoreName & "," & vbCrLf)
 
-                    SBuilder1.Append(SupName & ",")
+                    SBuilder1.Append(StoreName & ",")
                 Else
-                    SBuilder.Append(SupName & vbCrLf)
+                    SBuilder.Append(StoreName & vbCrLf)
 
-                    SBuilder1.Append(SupName)
+                    SBuilder1.Append(StoreName)
                 End If
 
                 If (XmlNodeStore.Attributes("Address1").Value <> "") And (XmlNodeStore.Attributes("Address2").Value <> "") Then
@@ -209,7 +209,7 @@ Public Class BRINELOR
                     SBuilder1.Append("Phone No : " & XmlNodeStore.Attributes("Mobile").Value)
                 End If
 
-                XRPurchaseOrder.lblStoreAddress.Text = Sbuilder1.ToString
+                XRPurchaseOrder.lblStoreAddress.Text = SBuilder1.ToString
                 XRPurchaseOrder.CellStoreAdd.Text = SBuilder.ToString
 
                 If (XmlNodeStore.Attributes("TINNumber").Value) <> "" Then
@@ -375,9 +375,8 @@ Public Class BRINELOR
 
             Dim message As String = ""
 
-            ' SupName is the store brand name, or the client name when the store has none, and
-            ' never the supplier's name.
-            XRPurchaseOrder.cellSBrandName.Text = "Invoice to be raised on " & SupName
+            ' StoreName is the store brand name, or the client name when the store has none.
+            XRPurchaseOrder.cellSBrandName.Text = "Invoice to be raised on " & StoreName
             Return XRPurchaseOrder
 
         Catch ex As Exception
