@@ -31,22 +31,16 @@ Public Class BRINELOR
         Dim XmlStore As XmlDocument
         Dim XmlNodeStore As XmlNode
         Dim StoreName As String = ""
-        Dim Supname1 As String
         Dim Results As String
         Dim DS As DataSet
-        Dim CST As Double = 0, TIN As Double
         Dim ResultData, ResultStore, ResultDetails As String
-        Dim DsDetails, DS1 As DataSet
+        Dim DsDetails As DataSet
         Dim SBuilder, SBuilder1 As New StringBuilder
         Dim Hst As Hashtable
-        Dim Length, modlength As Integer
         Dim PoValiddate As String
         Dim IpoNumber As String
-        Dim IpoDate As String
         Dim XRPurchaseOrder As RIPO4BRINELOR
-        Dim YearMonth As String()
 
-        Dim SBuilder2 As New StringBuilder
         Dim SupSBuilder1 As New StringBuilder
 
         Try
@@ -59,9 +53,7 @@ Public Class BRINELOR
             XRPurchaseOrder = New RIPO4BRINELOR
 
             Hst = New Hashtable
-            ' The date is kept as yyyy-MM-dd so the split further down yields year, month and day
-            ' in a fixed order.
-            Dim Temp As String = Format(m_IPODate, "yyyy-MM-dd")
+            ' The order date is passed as yyyy-MM-dd text.
             m_date = Format(m_IPODate, "yyyy-MM-dd")
             Hst.Add("gDate", m_date)
             Hst.Add("gSeries", m_IPOSeries)
@@ -245,10 +237,6 @@ Public Class BRINELOR
             If XmlSup IsNot Nothing Then
                 XmlSupnode = XmlSup.DocumentElement.SelectSingleNode("//SupplierDetails/Supplier")
 
-                If XmlSupnode.Attributes("SupplierName").Value <> "" Or Not (XmlSupnode.Attributes("SupplierName").Value Is Nothing) Then
-                    Supname1 = XmlSupnode.Attributes("SupplierName").Value
-                End If
-
                 XRPurchaseOrder.CellSupplierID.Text = XmlSupnode.Attributes("SupplierCode").Value
 
                 If (XmlSupnode.Attributes("SupplierName").Value) <> "" Then
@@ -325,14 +313,6 @@ Public Class BRINELOR
                 End If
             End If
 
-            Length = DsDetails.Tables(0).Rows.Count
-            Modlength = Length Mod 28
-
-            YearMonth = Temp.Split("-"c)
-
-            ' The yyyy-MM-dd parts are reversed into dd/MM/yyyy.
-            IpoDate = YearMonth(2) & "/" & YearMonth(1) & "/" & YearMonth(0)
-
             XRPurchaseOrder.CellPONumber.Text = IpoNumber
             XRPurchaseOrder.CellPoDate.Text = DS.Tables(0).Rows(0).Item("IPoDateNew")
             XRPurchaseOrder.CellDeliveryDate.Text = DS.Tables(0).Rows(0).Item("IPODateANDLeadTime")
@@ -345,8 +325,6 @@ Public Class BRINELOR
             ' "Products.<column>", so the detail XML must supply those exact column names.
             XRPurchaseOrder.DetailReport.DataSource = DsDetails
             XRPurchaseOrder.DetailReport.DataMember = "Products"
-
-            Dim str, binding As String
 
             ' Bindings are added on every call. This stays correct only because a new report
             ' object is created at the start of each call.
@@ -372,8 +350,6 @@ Public Class BRINELOR
             XRPurchaseOrder.CellpoDateNew.Text = DS.Tables(0).Rows(0).Item("IPoDateNew")
 
             XRPurchaseOrder.lblTotalvat.Text = DS.Tables(0).Rows(0).Item("TotalVAT")
-
-            Dim message As String = ""
 
             ' StoreName is the store brand name, or the client name when the store has none.
             XRPurchaseOrder.cellSBrandName.Text = "Invoice to be raised on " & StoreName
